@@ -53,6 +53,13 @@ Public Class MovimientosFondoDataSetTests
         Assert.Equal(250D, ds.MovimientosFondo(1).ImporteMovimiento)
     End Sub
 
+    Private Shared Function XmlRoundTrip(Of T)(value As T) As T
+        Dim serializer As New XmlSerializer(GetType(T))
+        Dim writer As New StringWriter()
+        serializer.Serialize(writer, value)
+        Return CType(serializer.Deserialize(New StringReader(writer.ToString())), T)
+    End Function
+
     <Fact>
     Public Sub RecordsMovementsWithTypedValues()
         Dim id = Guid.NewGuid()
@@ -143,11 +150,7 @@ Public Class MovimientosFondoDataSetTests
         Dim id = Guid.NewGuid()
         Dim ds = Sample(id)
         ds.SchemaSerializationMode = mode
-        Dim serializer As New XmlSerializer(GetType(MovimientosFondoDataSet))
-        Dim writer As New StringWriter()
-        serializer.Serialize(writer, ds)
-        Dim copy = CType(serializer.Deserialize(New StringReader(writer.ToString())), MovimientosFondoDataSet)
-        AssertSample(copy, id)
+        AssertSample(XmlRoundTrip(ds), id)
     End Sub
 
     <Fact>
@@ -155,10 +158,7 @@ Public Class MovimientosFondoDataSetTests
         Dim id = Guid.NewGuid()
         Dim table As New MovimientosFondoDataSet.MovimientosFondoDataTable()
         AddFull(table, id)
-        Dim serializer As New XmlSerializer(GetType(MovimientosFondoDataSet.MovimientosFondoDataTable))
-        Dim writer As New StringWriter()
-        serializer.Serialize(writer, table)
-        Dim copy = CType(serializer.Deserialize(New StringReader(writer.ToString())), MovimientosFondoDataSet.MovimientosFondoDataTable)
+        Dim copy = XmlRoundTrip(table)
         Assert.Equal(1, copy.Count)
         AssertFull(copy.FindById(id), id)
     End Sub
