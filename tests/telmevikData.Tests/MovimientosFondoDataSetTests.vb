@@ -60,6 +60,16 @@ Public Class MovimientosFondoDataSetTests
         Return CType(serializer.Deserialize(New StringReader(writer.ToString())), T)
     End Function
 
+#Disable Warning SYSLIB0011
+    Private Shared Function BinaryRoundTrip(Of T)(value As T) As T
+        Dim formatter As New BinaryFormatter()
+        Dim stream As New MemoryStream()
+        formatter.Serialize(stream, value)
+        stream.Position = 0
+        Return CType(formatter.Deserialize(stream), T)
+    End Function
+#Enable Warning SYSLIB0011
+
     <Fact>
     Public Sub RecordsMovementsWithTypedValues()
         Dim id = Guid.NewGuid()
@@ -154,16 +164,16 @@ Public Class MovimientosFondoDataSetTests
     End Sub
 
     <Fact>
-    Public Sub RoundTripsOwnTableThroughXmlSerializer()
+    Public Sub RoundTripsOwnTableThroughXmlSerializerAndBinaryFormatter()
         Dim id = Guid.NewGuid()
         Dim table As New MovimientosFondoDataSet.MovimientosFondoDataTable()
         AddFull(table, id)
-        Dim copy = XmlRoundTrip(table)
-        Assert.Equal(1, copy.Count)
-        AssertFull(copy.FindById(id), id)
+        For Each copy In {XmlRoundTrip(table), BinaryRoundTrip(table)}
+            Assert.Equal(1, copy.Count)
+            AssertFull(copy.FindById(id), id)
+        Next
     End Sub
 
-#Disable Warning SYSLIB0011
     <Theory>
     <InlineData(SchemaSerializationMode.IncludeSchema)>
     <InlineData(SchemaSerializationMode.ExcludeSchema)>
@@ -171,17 +181,12 @@ Public Class MovimientosFondoDataSetTests
         Dim id = Guid.NewGuid()
         Dim ds = Sample(id)
         ds.SchemaSerializationMode = mode
-        Dim formatter As New BinaryFormatter()
-        Dim stream As New MemoryStream()
-        formatter.Serialize(stream, ds)
-        stream.Position = 0
-        Dim copy = CType(formatter.Deserialize(stream), MovimientosFondoDataSet)
+        Dim copy = BinaryRoundTrip(ds)
         AssertSample(copy, id)
         Assert.Same(copy.Tables("MovimientosFondo"), copy.MovimientosFondo)
         AddFull(copy.MovimientosFondo, Guid.NewGuid())
         Assert.Equal(3, copy.MovimientosFondo.Count)
     End Sub
-#Enable Warning SYSLIB0011
 
     <Fact>
     Public Sub ClonesAndCopies()
