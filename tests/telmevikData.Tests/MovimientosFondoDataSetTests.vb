@@ -153,16 +153,6 @@ Public Class MovimientosFondoDataSetTests
         AssertSample(loaded, id)
     End Sub
 
-    <Theory>
-    <InlineData(SchemaSerializationMode.IncludeSchema)>
-    <InlineData(SchemaSerializationMode.ExcludeSchema)>
-    Public Sub RoundTripsThroughXmlSerializer(mode As SchemaSerializationMode)
-        Dim id = Guid.NewGuid()
-        Dim ds = Sample(id)
-        ds.SchemaSerializationMode = mode
-        AssertSample(XmlRoundTrip(ds), id)
-    End Sub
-
     <Fact>
     Public Sub RoundTripsOwnTableThroughXmlSerializerAndBinaryFormatter()
         Dim id = Guid.NewGuid()
@@ -177,15 +167,16 @@ Public Class MovimientosFondoDataSetTests
     <Theory>
     <InlineData(SchemaSerializationMode.IncludeSchema)>
     <InlineData(SchemaSerializationMode.ExcludeSchema)>
-    Public Sub RoundTripsThroughBinaryFormatter(mode As SchemaSerializationMode)
+    Public Sub RoundTripsThroughXmlSerializerAndBinaryFormatter(mode As SchemaSerializationMode)
         Dim id = Guid.NewGuid()
         Dim ds = Sample(id)
         ds.SchemaSerializationMode = mode
-        Dim copy = BinaryRoundTrip(ds)
-        AssertSample(copy, id)
-        Assert.Same(copy.Tables("MovimientosFondo"), copy.MovimientosFondo)
-        AddFull(copy.MovimientosFondo, Guid.NewGuid())
-        Assert.Equal(3, copy.MovimientosFondo.Count)
+        For Each copy In {XmlRoundTrip(ds), BinaryRoundTrip(ds)}
+            AssertSample(copy, id)
+            Assert.Same(copy.Tables("MovimientosFondo"), copy.MovimientosFondo)
+            AddFull(copy.MovimientosFondo, Guid.NewGuid())
+            Assert.Equal(3, copy.MovimientosFondo.Count)
+        Next
     End Sub
 
     <Fact>
