@@ -1,6 +1,3 @@
-Imports System.Runtime.Serialization.Formatters.Binary
-Imports System.Xml.Serialization
-
 Public Class MovimientosFondoDataSetTests
     Private Shared ReadOnly Fecha As New Date(2026, 3, 14, 10, 30, 0)
 
